@@ -82,6 +82,9 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
 
         Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
+            ' Mono also calls this when a list that is being filled moves the current row onto the
+            ' new-row line before the grid shows the filled item; no row is started then.
+            If BindingContext(DataSource, DataMember).Count <> Rows.Count - 1 Then Return
             MyBase.OnUserAddedRow(e)
             RaiseEvent AfterRowInsert(Me, New RowEventArgs())
         End Sub
