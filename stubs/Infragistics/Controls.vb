@@ -3,6 +3,24 @@
 ' Look-only settings are accepted and kept; they do not change what is drawn.
 Imports System.ComponentModel
 
+Namespace Infragistics.Win
+
+    Friend Module BindingWriter
+        ''' <summary>
+        ''' Writes a value the user changed to the control's data source at once: Mono's
+        ''' BindingSource.EndEdit does not read it from the control.
+        ''' </summary>
+        Friend Sub WriteBindings(ByVal control As Control)
+            For Each binding As Binding In control.DataBindings
+                Try
+                    binding.WriteValue()
+                Catch ex As FormatException
+                End Try
+            Next
+        End Sub
+    End Module
+End Namespace
+
 Namespace Infragistics.Win.UltraWinEditors
 
     Public Class UltraTextEditor
@@ -10,6 +28,11 @@ Namespace Infragistics.Win.UltraWinEditors
         Implements ISupportInitialize
 
         Public Property Appearance As Appearance
+
+        Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
+            MyBase.OnTextChanged(e)
+            If Focused Then WriteBindings(Me)
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -32,7 +55,10 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Public Sub New()
             Controls.Add(m_picker)
-            AddHandler m_picker.ValueChanged, Sub(sender, e) RaiseEvent ValueChanged(Me, EventArgs.Empty)
+            AddHandler m_picker.ValueChanged, Sub(sender, e)
+                                                  RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                                                  If m_picker.Focused Then WriteBindings(Me)
+                                              End Sub
         End Sub
 
         Public Property Value As Object

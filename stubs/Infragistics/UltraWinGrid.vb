@@ -82,9 +82,9 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
 
         Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
-            ' Mono also calls this when a list that is being filled moves the current row onto the
-            ' new-row line before the grid shows the filled item; no row is started then.
-            If BindingContext(DataSource, DataMember).Count <> Rows.Count - 1 Then Return
+            ' Mono also calls this when a list that is cleared or filled moves the current row onto
+            ' the new-row line; only the user, in this grid, starts a row.
+            If Not ContainsFocus OrElse BindingContext(DataSource, DataMember).Count <> Rows.Count - 1 Then Return
             MyBase.OnUserAddedRow(e)
             RaiseEvent AfterRowInsert(Me, New RowEventArgs())
         End Sub
@@ -225,6 +225,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Protected Overrides Sub OnSelectionChangeCommitted(ByVal e As EventArgs)
             MyBase.OnSelectionChangeCommitted(e)
             Value = SelectedValue
+            WriteBindings(Me)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -49,20 +49,20 @@ Namespace Infragistics.Win.UltraWinToolbars
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             Dim area As UltraToolbarsDockArea = DockWithinContainer.Controls.OfType(Of UltraToolbarsDockArea)().FirstOrDefault(
                 Function(dockArea) dockArea.ToolbarsManager Is Me AndAlso dockArea.DockedPosition = DockedPosition.Top)
-            Dim height As Integer = 0
             For Each toolbar As UltraToolbar In Toolbars.OrderBy(Function(bar) Not bar.IsMainMenuBar)
                 Dim strip As ToolStrip = If(toolbar.IsMainMenuBar, New MenuStrip(), New ToolStrip())
                 strip.Name = toolbar.Key
                 strip.Dock = DockStyle.Top
+                ' Tools wrap onto more rows rather than overflow, which Mono draws over the first tool.
+                strip.LayoutStyle = ToolStripLayoutStyle.Flow
+                AddHandler strip.SizeChanged, Sub(sender, e) area.Height = area.Controls.Cast(Of Control)().Sum(Function(control) control.Height)
                 AddItems(strip.Items, toolbar.NonInheritedTools, toolbar.IsMainMenuBar, True)
                 area.Controls.Add(strip)
                 area.Controls.SetChildIndex(strip, 0)
-                height += strip.Height
                 If toolbar.IsMainMenuBar AndAlso TypeOf DockWithinContainer Is Form Then
                     CType(DockWithinContainer, Form).MainMenuStrip = CType(strip, MenuStrip)
                 End If
             Next
-            area.Height = height
             For Each pair As KeyValuePair(Of Control, String) In m_contextMenus
                 Dim menu As New ContextMenuStrip()
                 AddItems(menu.Items, CType(Tools(pair.Value), PopupMenuTool).Tools, True, False)
