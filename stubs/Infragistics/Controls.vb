@@ -8,7 +8,8 @@ Namespace Infragistics.Win
     Friend Module BindingWriter
         ''' <summary>
         ''' Writes a value the user changed to the control's data source at once: Mono's
-        ''' BindingSource.EndEdit does not read it from the control.
+        ''' BindingSource.EndEdit does not read it from the control. The editors that do this skip
+        ''' validation, where Mono's binding refuses an empty value and so keeps the form open.
         ''' </summary>
         Friend Sub WriteBindings(ByVal control As Control)
             For Each binding As Binding In control.DataBindings
@@ -28,6 +29,10 @@ Namespace Infragistics.Win.UltraWinEditors
         Implements ISupportInitialize
 
         Public Property Appearance As Appearance
+
+        Public Sub New()
+            CausesValidation = False
+        End Sub
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e)
@@ -54,6 +59,8 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            CausesValidation = False
+            m_picker.CausesValidation = False
             Controls.Add(m_picker)
             AddHandler m_picker.ValueChanged, Sub(sender, e)
                                                   RaiseEvent ValueChanged(Me, EventArgs.Empty)

@@ -174,6 +174,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Public Sub New()
             DropDownStyle = ComboBoxStyle.DropDownList
+            CausesValidation = False
         End Sub
 
         Public Shadows Property DataSource As Object

@@ -1,0 +1,120 @@
+Imports System.Data.Common
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Drives the forms as a user would: through the tools the toolbars manager built.</summary>
+Friend Module Ui
+    Friend Function Tool(ByVal form As Control, ByVal key As String) As ToolStripItem
+        For Each control As Control In form.Controls
+            Dim found As ToolStripItem = If(TypeOf control Is ToolStrip, FindItem(CType(control, ToolStrip).Items, key), Tool(control, key))
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    Private Function FindItem(ByVal items As ToolStripItemCollection, ByVal key As String) As ToolStripItem
+        For Each item As ToolStripItem In items
+            If item.Name = key Then Return item
+            If TypeOf item Is ToolStripDropDownItem Then
+                Dim found As ToolStripItem = FindItem(CType(item, ToolStripDropDownItem).DropDownItems, key)
+                If found IsNot Nothing Then Return found
+            End If
+        Next
+        Return Nothing
+    End Function
+
+    Friend Sub ClickTool(ByVal form As Control, ByVal key As String)
+        Tool(form, key).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Runs trigger, which opens a modal form that match picks; inside runs on it, then it is closed.
+    ''' Returns whether such a form opened.
+    ''' </summary>
+    Friend Function WhileModal(ByVal trigger As Action, ByVal match As Func(Of Form, Boolean), Optional ByVal inside As Action(Of Form) = Nothing) As Boolean
+        Dim failure As Exception = Nothing
+        Dim opened As Boolean = False
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub(sender, e)
+                                   Dim form As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso match(f))
+                                   Dim unexpected As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso IsMessageBox(f) AndAlso Not match(f))
+                                   If unexpected IsNot Nothing Then
+                                       failure = New Exception("Unexpected message: " & MessageText(unexpected))
+                                       unexpected.Close()
+                                   End If
+                                   If form Is Nothing Then Return
+                                   timer.Stop()
+                                   opened = True
+                                   Try
+                                       If inside IsNot Nothing Then inside(form)
+                                   Catch ex As Exception
+                                       failure = ex
+                                   End Try
+                                   If Not form.IsDisposed AndAlso form.Visible Then form.Close()
+                               End Sub
+        timer.Start()
+        trigger()
+        timer.Dispose()
+        If failure IsNot Nothing Then Throw New Exception("Failed inside the modal form", failure)
+        Return opened
+    End Function
+
+    Friend Function MessageText(ByVal form As Form) As String
+        Return CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(form))
+    End Function
+
+    Friend Function IsMessageBox(ByVal form As Form) As Boolean
+        Return form.GetType().Name = "MessageBoxForm"
+    End Function
+
+    ''' <summary>Clicks the tool on the list, which opens the order dialog; inside runs on it.</summary>
+    Friend Sub WithDialog(ByVal list As frmOrderList, ByVal key As String, ByVal inside As Action(Of frmOrderDetail))
+        Assert.True(WhileModal(Sub() ClickTool(list, key), Function(f) TypeOf f Is frmOrderDetail,
+                               Sub(f) inside(CType(f, frmOrderDetail))))
+    End Sub
+
+    Friend Function OpenList() As frmOrderList
+        Dim list As New frmOrderList()
+        list.Show()
+        Application.DoEvents()
+        Return list
+    End Function
+
+    ''' <summary>Clicks the order's row in the list.</summary>
+    Friend Sub SelectOrder(ByVal list As frmOrderList, ByVal orderID As Integer)
+        list.grdList.CurrentCell = list.grdList.Rows(list.bsList.Find("OrderID", orderID)).Cells("OrderID")
+        Application.DoEvents()
+    End Sub
+
+    Friend Function CurrentOrder(ByVal list As frmOrderList) As DataRow
+        Return CType(list.bsList.Current, DataRowView).Row
+    End Function
+
+    ''' <summary>Starts a line on the dialog's new-row line, gives it the product and commits it.</summary>
+    Friend Sub AddLine(ByVal dialog As frmOrderDetail, ByVal productID As Integer)
+        Dim grid As DataGridView = dialog.grdDetail
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells("UnitPrice")
+        CType(grid.CurrentRow.DataBoundItem, DataRowView)("ProductID") = productID
+        grid.CurrentCell = grid.Rows(0).Cells("UnitPrice")
+        Application.DoEvents()
+    End Sub
+End Module
+
+''' <summary>The database, through the program's own configuration.</summary>
+Friend Module Db
+    Friend Function Scalar(ByVal sql As String) As Object
+        Using connection As DbConnection = New NorthWindObject().Connection
+            connection.Open()
+            Using command As DbCommand = connection.CreateCommand()
+                command.CommandText = sql
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Friend Function Count(ByVal sql As String) As Integer
+        Return CInt(Scalar(sql))
+    End Function
+End Module
