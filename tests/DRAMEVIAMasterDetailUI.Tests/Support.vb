@@ -91,14 +91,9 @@ Friend Module Ui
         Return CType(list.bsList.Current, DataRowView).Row
     End Function
 
-    ''' <summary>Starts a line on the dialog's new-row line, gives it the product and commits it.</summary>
-    Friend Sub AddLine(ByVal dialog As frmOrderDetail, ByVal productID As Integer)
-        Dim grid As DataGridView = dialog.grdDetail
-        grid.Focus()
-        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells("UnitPrice")
-        CType(grid.CurrentRow.DataBoundItem, DataRowView)("ProductID") = productID
-        grid.CurrentCell = grid.Rows(0).Cells("UnitPrice")
-        Application.DoEvents()
+    ''' <summary>Adds a line to the lines that the dialog saves.</summary>
+    Friend Sub AddLine(ByVal dialog As frmOrderDetail, ByVal orderID As Integer, ByVal productID As Integer)
+        CType(dialog.bsOrderDetail.DataSource, DataSetNorthWind).Order_Details.Rows.Add(orderID, productID)
     End Sub
 End Module
 

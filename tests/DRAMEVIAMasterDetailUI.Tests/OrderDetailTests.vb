@@ -1,0 +1,126 @@
+''' <summary>The order dialog: jobs 6 to 10, and the rules that saving and cancelling rest on.</summary>
+Public Class OrderDetailTests
+    <Fact>
+    Public Sub ANewLineTakesTheKeyOfTheEditedOrder()
+        Using list As frmOrderList = OpenList()
+            SelectOrder(list, 10249)
+            WithDialog(list, "mnuEdit",
+                Sub(dialog)
+                    Dim grid As DataGridView = dialog.grdDetail
+                    grid.Focus()
+                    grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells("UnitPrice")
+                    Assert.Equal(10249, CType(grid.CurrentRow.DataBoundItem, DataRowView)("OrderID"))
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SavingANewOrderWritesItAndItsLinesUnderTheDatabaseKey()
+        Using list As frmOrderList = OpenList()
+            WithDialog(list, "mnuNew",
+                Sub(dialog)
+                    Dim order As DataRow = CurrentOrder(list)
+                    order("CustomerID") = "VINET"
+                    order("EmployeeID") = 2
+                    AddLine(dialog, 54314, 14)
+                    ClickTool(dialog, "mnuSave")
+                    Assert.Equal(EditMode.None, dialog.EditMode)
+                    Dim orderID As Integer = CInt(order("OrderID"))
+                    Assert.Equal(orderID, Count("SELECT MAX(OrderID) FROM Orders WHERE CustomerID = 'VINET' AND EmployeeID = 2"))
+                    Assert.Equal(1, Count("SELECT COUNT(*) FROM [Order Details] WHERE ProductID = 14 AND OrderID = " & orderID))
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SavingAnEditedOrderUpdatesItAndItsLines()
+        Using list As frmOrderList = OpenList()
+            SelectOrder(list, 10250)
+            WithDialog(list, "mnuEdit",
+                Sub(dialog)
+                    CurrentOrder(list)("Freight") = 70.5D
+                    AddLine(dialog, 10250, 11)
+                    ClickTool(dialog, "mnuSave")
+                    Assert.Equal(EditMode.None, dialog.EditMode)
+                End Sub)
+        End Using
+        Assert.Equal(70.5D, CDec(Scalar("SELECT Freight FROM Orders WHERE OrderID = 10250")))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = 10250 AND ProductID = 11"))
+    End Sub
+
+    <Fact>
+    Public Sub AFailingLineRollsTheWholeSaveBackAndKeepsTheMode()
+        Dim orders As Integer = Count("SELECT COUNT(*) FROM Orders")
+        Using list As frmOrderList = OpenList()
+            WithDialog(list, "mnuNew",
+                Sub(dialog)
+                    CurrentOrder(list)("CustomerID") = "HANAR"
+                    AddLine(dialog, 54314, 9999)
+                    Assert.True(WhileModal(Sub() ClickTool(dialog, "mnuSave"), AddressOf IsMessageBox))
+                    Assert.Equal(EditMode.AddNew, dialog.EditMode)
+                End Sub)
+        End Using
+        Assert.Equal(orders, Count("SELECT COUNT(*) FROM Orders"))
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM [Order Details] WHERE ProductID = 9999"))
+    End Sub
+
+    <Fact>
+    Public Sub CancelUndoesTheChangesAndReturnsToBrowsing()
+        Using list As frmOrderList = OpenList()
+            SelectOrder(list, 10248)
+            WithDialog(list, "mnuEdit",
+                Sub(dialog)
+                    CurrentOrder(list)("Freight") = 1D
+                    ClickTool(dialog, "mnuCancel")
+                    Assert.Equal(32.38D, CDec(CurrentOrder(list)("Freight")))
+                    Assert.Equal(EditMode.None, dialog.EditMode)
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CancelOfANewOrderRemovesItsRow()
+        Using list As frmOrderList = OpenList()
+            WithDialog(list, "mnuNew", Sub(dialog) ClickTool(dialog, "mnuCancel"))
+            Assert.Null(list.dsNorthWind.Orders.Rows.Find(68465))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DialogEditNewAndCloseSwitchModeAddAnOrderAndClose()
+        Using list As frmOrderList = OpenList()
+            WithDialog(list, "mnuEdit",
+                Sub(dialog)
+                    ClickTool(dialog, "mnuCancel")
+                    ClickTool(dialog, "mnuEdit")
+                    Assert.Equal(EditMode.Edit, dialog.EditMode)
+                    ClickTool(dialog, "mnuCancel")
+                    ClickTool(dialog, "mnuNew")
+                    Assert.Equal(EditMode.AddNew, dialog.EditMode)
+                    Assert.Equal(DataRowState.Added, CurrentOrder(list).RowState)
+                    ClickTool(dialog, "mnuClose")
+                    Assert.False(dialog.Visible)
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheToolbarFollowsTheMode()
+        Using list As frmOrderList = OpenList()
+            WithDialog(list, "mnuEdit",
+                Sub(dialog)
+                    AssertEnabled(dialog, True, "mnuSave", "mnuCancel")
+                    AssertEnabled(dialog, False, "mnuNew", "mnuEdit", "mnuRefresh", "mnuMoveNext", "popMovePrev")
+                    ClickTool(dialog, "mnuCancel")
+                    AssertEnabled(dialog, True, "mnuNew", "mnuEdit", "mnuDelete", "popPrint", "mnuRefresh")
+                    AssertEnabled(dialog, False, "mnuSave", "mnuCancel")
+                End Sub)
+        End Using
+    End Sub
+
+    Private Shared Sub AssertEnabled(ByVal dialog As frmOrderDetail, ByVal enabled As Boolean, ByVal ParamArray keys() As String)
+        For Each key As String In keys
+            Assert.True(Tool(dialog, key).Enabled = enabled, key)
+        Next
+    End Sub
+End Class
