@@ -102,11 +102,14 @@ Namespace Microsoft.Practices.EnterpriseLibrary.Data
                     Dim index As Integer = 0
                     Do
                         Dim table As DataTable = dataSet.Tables(tableNames(index))
+                        Dim columns(reader.FieldCount - 1) As DataColumn
+                        For i As Integer = 0 To reader.FieldCount - 1
+                            columns(i) = table.Columns(reader.GetName(i))
+                        Next
                         While reader.Read()
                             Dim values(table.Columns.Count - 1) As Object
-                            For i As Integer = 0 To reader.FieldCount - 1
-                                Dim column As DataColumn = table.Columns(reader.GetName(i))
-                                If column IsNot Nothing Then values(column.Ordinal) = reader.GetValue(i)
+                            For i As Integer = 0 To columns.Length - 1
+                                If columns(i) IsNot Nothing Then values(columns(i).Ordinal) = reader.GetValue(i)
                             Next
                             table.LoadDataRow(values, LoadOption.OverwriteChanges)
                         End While

@@ -164,7 +164,6 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Private m_dataSource As Object
         Private m_dataMember As String
-        Private m_list As BindingSource
         Private m_value As Object
 
         Public Event ValueChanged As EventHandler
@@ -199,9 +198,9 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Private Sub BindList()
             If m_dataSource Is Nothing Then Return
-            m_list = New BindingSource(m_dataSource, m_dataMember)
-            MyBase.DataSource = m_list
-            AddHandler m_list.ListChanged, Sub(sender, e) ShowValue()
+            Dim list As New BindingSource(m_dataSource, m_dataMember)
+            MyBase.DataSource = list
+            AddHandler list.ListChanged, Sub(sender, e) ShowValue()
         End Sub
 
         Public Property Value As Object
