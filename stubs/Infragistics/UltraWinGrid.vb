@@ -17,6 +17,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event DoubleClickRow As DoubleClickRowEventHandler
         Public Event AfterRowInsert As RowEventHandler
 
+        Private m_endedNewRow As Integer = -1
+        Private m_addedItem As IEditableObject
+        Private m_moveDepth As Integer
+
         ''' <summary>The current row, Nothing where there is none.</summary>
         Public ReadOnly Property ActiveRow As UltraGridRow
             Get
@@ -67,7 +71,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim name As String = column.Name & "_" & valueListName
             If Not Columns.Contains(name) Then
                 Columns.Insert(column.Index, New DataGridViewComboBoxColumn With {
-                    .Name = name, .DataPropertyName = column.DataPropertyName, .HeaderText = column.HeaderText,
+                    .CellTemplate = New ValueListCell, .Name = name, .DataPropertyName = column.DataPropertyName, .HeaderText = column.HeaderText,
                     .DataSource = New BindingSource(dropDown.DataSource, dropDown.DataMember),
                     .DisplayMember = dropDown.DisplayMember, .ValueMember = dropDown.ValueMember})
             End If
@@ -81,13 +85,86 @@ Namespace Infragistics.Win.UltraWinGrid
             End If
         End Sub
 
+        Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+            m_moveDepth += 1
+            Try
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Finally
+                m_moveDepth -= 1
+            End Try
+        End Function
+
+        Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnCellEndEdit(e)
+            If m_addedItem Is Nothing OrElse e.RowIndex <> NewRowIndex Then Return
+            ' Mono goes on to open a fresh new-row line and move there, so the line typed is added
+            ' now and OnUserAddedRow goes back to it. Adding raises ItemAdded once more, for which
+            ' Mono's grid would show a second row, so the source holds its events meanwhile.
+            Dim item As IEditableObject = m_addedItem
+            Dim source As BindingSource = CType(DataSource, BindingSource)
+            Dim failure As Exception = Nothing
+            m_addedItem = Nothing
+            source.RaiseListChangedEvents = False
+            Try
+                item.EndEdit()
+                m_endedNewRow = e.RowIndex
+            Catch ex As Exception
+                failure = ex
+            Finally
+                source.RaiseListChangedEvents = True
+            End Try
+            If failure Is Nothing Then Return
+            ' A line that cannot be added is dropped and the error shown.
+            item.CancelEdit()
+            MessageBox.Show(failure.Message)
+        End Sub
+
         Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
-            ' Mono also calls this when a list that is cleared or filled moves the current row onto
-            ' the new-row line; only the user, in this grid, starts a row.
-            If Not ContainsFocus OrElse BindingContext(DataSource, DataMember).Count <> Rows.Count - 1 Then Return
+            If m_endedNewRow >= 0 Then
+                Dim rowIndex As Integer = m_endedNewRow
+                m_endedNewRow = -1
+                CurrentCell = Rows(rowIndex).Cells(CurrentCell.ColumnIndex)
+                Return
+            End If
+            ' Mono also calls this when a list that is cleared or filled, or a row that is removed or
+            ' cancelled, moves the current row onto the new-row line; only the user, in this grid,
+            ' starts a row, by moving there.
+            If m_moveDepth > 1 OrElse Not ContainsFocus OrElse BindingContext(DataSource, DataMember).Count <> Rows.Count - 1 Then Return
             MyBase.OnUserAddedRow(e)
+            m_addedItem = CType(CurrentRow.DataBoundItem, IEditableObject)
             RaiseEvent AfterRowInsert(Me, New RowEventArgs())
         End Sub
+    End Class
+
+    ''' <summary>
+    ''' A combo cell that shows the display member of the list item whose value member is the cell's
+    ''' value, and stores the value member of the item picked (Mono's own cell does neither).
+    ''' </summary>
+    Friend Class ValueListCell
+        Inherits DataGridViewComboBoxCell
+
+        Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, ByVal valueTypeConverter As TypeConverter, ByVal formattedValueTypeConverter As TypeConverter, ByVal context As DataGridViewDataErrorContexts) As Object
+            Return Convert.ToString(Find(ValueMember, value, DisplayMember))
+        End Function
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
+            Return If(Find(DisplayMember, formattedValue, ValueMember), DBNull.Value)
+        End Function
+
+        Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
+            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+            Dim editor As ComboBox = CType(DataGridView.EditingControl, ComboBox)
+            editor.SelectedIndex = editor.FindStringExact(CStr(initialFormattedValue))
+        End Sub
+
+        ''' <summary>The toMember of the list item whose fromMember is value, Nothing where none is.</summary>
+        Private Function Find(ByVal fromMember As String, ByVal value As Object, ByVal toMember As String) As Object
+            For Each item As Object In CType(DataSource, IList)
+                Dim properties As PropertyDescriptorCollection = TypeDescriptor.GetProperties(item)
+                If Convert.ToString(properties(fromMember).GetValue(item)) = Convert.ToString(value) Then Return properties(toMember).GetValue(item)
+            Next
+            Return Nothing
+        End Function
     End Class
 
     Public Delegate Sub DoubleClickRowEventHandler(ByVal sender As Object, ByVal e As DoubleClickRowEventArgs)

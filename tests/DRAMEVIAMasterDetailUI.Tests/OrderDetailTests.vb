@@ -1,15 +1,22 @@
 ''' <summary>The order dialog: jobs 6 to 10, and the rules that saving and cancelling rest on.</summary>
 Public Class OrderDetailTests
     <Fact>
-    Public Sub ANewLineTakesTheKeyOfTheEditedOrder()
+    Public Sub ANewLineTakesTheKeyOfTheEditedOrderAndTheProductPicked()
         Using list As frmOrderList = OpenList()
             SelectOrder(list, 10249)
             WithDialog(list, "mnuEdit",
                 Sub(dialog)
                     Dim grid As DataGridView = dialog.grdDetail
                     grid.Focus()
-                    grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells("UnitPrice")
-                    Assert.Equal(10249, CType(grid.CurrentRow.DataBoundItem, DataRowView)("OrderID"))
+                    grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(grid.Columns.OfType(Of DataGridViewComboBoxColumn)().Single().Index)
+                    grid.BeginEdit(True)
+                    Dim products As ComboBox = CType(grid.EditingControl, ComboBox)
+                    products.SelectedIndex = products.FindStringExact("Queso Cabrales")
+                    grid.NotifyCurrentCellDirty(True)
+                    grid.EndEdit()
+                    Dim line As DataRow = CType(grid.CurrentRow.DataBoundItem, DataRowView).Row
+                    Assert.Equal(DataRowState.Added, line.RowState)
+                    Assert.Equal({10249, 11}, {line("OrderID"), line("ProductID")})
                 End Sub)
         End Using
     End Sub

@@ -32,30 +32,42 @@ Friend Module Ui
     ''' Runs trigger, which opens a modal form that match picks; inside runs on it, then it is closed.
     ''' Returns whether such a form opened.
     ''' </summary>
+    Private m_nesting As Integer
+
     Friend Function WhileModal(ByVal trigger As Action, ByVal match As Func(Of Form, Boolean), Optional ByVal inside As Action(Of Form) = Nothing) As Boolean
         Dim failure As Exception = Nothing
         Dim opened As Boolean = False
         Dim timer As New Timer With {.Interval = 50}
+        ' A second timer, as Mono does not tick a timer again while its own Tick runs; messages
+        ' are left to the innermost WhileModal.
+        Dim watcher As New Timer With {.Interval = 50}
+        m_nesting += 1
+        Dim nesting As Integer = m_nesting
+        AddHandler watcher.Tick, Sub(sender, e)
+                                     If nesting <> m_nesting Then Return
+                                     Dim unexpected As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso IsMessageBox(f) AndAlso Not match(f))
+                                     If unexpected Is Nothing Then Return
+                                     failure = New Exception("Unexpected message: " & MessageText(unexpected))
+                                     unexpected.Close()
+                                 End Sub
         AddHandler timer.Tick, Sub(sender, e)
                                    Dim form As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso match(f))
-                                   Dim unexpected As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso IsMessageBox(f) AndAlso Not match(f))
-                                   If unexpected IsNot Nothing Then
-                                       failure = New Exception("Unexpected message: " & MessageText(unexpected))
-                                       unexpected.Close()
-                                   End If
                                    If form Is Nothing Then Return
                                    timer.Stop()
                                    opened = True
                                    Try
                                        If inside IsNot Nothing Then inside(form)
                                    Catch ex As Exception
-                                       failure = ex
+                                       failure = If(failure, ex)
                                    End Try
                                    If Not form.IsDisposed AndAlso form.Visible Then form.Close()
                                End Sub
         timer.Start()
+        watcher.Start()
         trigger()
+        m_nesting -= 1
         timer.Dispose()
+        watcher.Dispose()
         If failure IsNot Nothing Then Throw New Exception("Failed inside the modal form", failure)
         Return opened
     End Function
