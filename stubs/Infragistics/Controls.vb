@@ -66,6 +66,8 @@ Namespace Infragistics.Win.UltraWinEditors
                                                   RaiseEvent ValueChanged(Me, EventArgs.Empty)
                                                   If m_picker.Focused Then WriteBindings(Me)
                                               End Sub
+            ' Mono's picker raises no ValueChanged when its check box is clicked.
+            AddHandler m_picker.MouseUp, Sub(sender, e) WriteBindings(Me)
         End Sub
 
         Public Property Value As Object
