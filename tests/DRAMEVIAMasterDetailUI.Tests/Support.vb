@@ -28,12 +28,12 @@ Friend Module Ui
         Application.DoEvents()
     End Sub
 
+    Private m_nesting As Integer
+
     ''' <summary>
     ''' Runs trigger, which opens a modal form that match picks; inside runs on it, then it is closed.
     ''' Returns whether such a form opened.
     ''' </summary>
-    Private m_nesting As Integer
-
     Friend Function WhileModal(ByVal trigger As Action, ByVal match As Func(Of Form, Boolean), Optional ByVal inside As Action(Of Form) = Nothing) As Boolean
         Dim failure As Exception = Nothing
         Dim opened As Boolean = False
