@@ -17,9 +17,12 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Event DoubleClickRow As DoubleClickRowEventHandler
         Public Event AfterRowInsert As RowEventHandler
 
-        Private m_endedNewRow As Integer = -1
+        ' The line started in the new-row line and not yet added to the list, its item, and the
+        ' values AfterRowInsert left in it.
+        Private m_addedRow As DataGridViewRow
         Private m_addedItem As IEditableObject
-        Private m_moveDepth As Integer
+        Private m_addedValues As Object()
+        Private m_currentClicked As Boolean
 
         ''' <summary>The current row, Nothing where there is none.</summary>
         Public ReadOnly Property ActiveRow As UltraGridRow
@@ -70,7 +73,7 @@ Namespace Infragistics.Win.UltraWinGrid
             If dropDown Is Nothing Then Return
             Dim name As String = column.Name & "_" & valueListName
             If Not Columns.Contains(name) Then
-                Columns.Insert(column.Index, New DataGridViewComboBoxColumn With {
+                Columns.Insert(column.Index + 1, New DataGridViewComboBoxColumn With {
                     .CellTemplate = New ValueListCell, .Name = name, .DataPropertyName = column.DataPropertyName, .HeaderText = column.HeaderText,
                     .DataSource = New BindingSource(dropDown.DataSource, dropDown.DataMember),
                     .DisplayMember = dropDown.DisplayMember, .ValueMember = dropDown.ValueMember})
@@ -85,55 +88,116 @@ Namespace Infragistics.Win.UltraWinGrid
             End If
         End Sub
 
+        ''' <summary>
+        ''' Leaving the line that the new-row line started ends it first: a cell still in edit is
+        ''' written, then the line is added or dropped. A dropped line moves the new-row line up by
+        ''' one: a move there goes to its new place, and Mono's caller, which holds the old one, is
+        ''' told that its own move was not made.
+        ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
-            m_moveDepth += 1
-            Try
-                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
-            Finally
-                m_moveDepth -= 1
-            End Try
+            Dim clickedAgain As Boolean = throughMouseClick AndAlso New Point(columnIndex, rowIndex) = CurrentCellAddress
+            If m_addedRow IsNot Nothing AndAlso rowIndex <> m_addedRow.Index Then
+                If Not EndEdit() Then Return False
+                Dim toNewRow As Boolean = rowIndex >= 0 AndAlso rowIndex = NewRowIndex
+                If EndAddedRow() AndAlso toNewRow Then
+                    SetCurrentCellAddressCore(columnIndex, NewRowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+                    Return False
+                End If
+            End If
+            ' Mono gives the list the new-row line's index as its position, which the list moves back
+            ' onto its last item, taking the current cell along; the list is put there first.
+            If rowIndex > 0 AndAlso rowIndex = NewRowIndex Then BindingContext(DataSource, DataMember).Position = rowIndex - 1
+            ' A click on the current cell begins its edit only once the cell has been clicked: one
+            ' reached with the keyboard is clicked into first, as any other cell is.
+            If clickedAgain Then
+                throughMouseClick = m_currentClicked
+                m_currentClicked = True
+            Else
+                m_currentClicked = throughMouseClick
+            End If
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
 
-        Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
-            MyBase.OnCellEndEdit(e)
-            If m_addedItem Is Nothing OrElse e.RowIndex <> NewRowIndex Then Return
-            ' Mono goes on to open a fresh new-row line and move there, so the line typed is added
-            ' now and OnUserAddedRow goes back to it. Adding raises ItemAdded once more, for which
-            ' Mono's grid would show a second row, so the source holds its events meanwhile.
+        ''' <summary>A click off the started line ends it before Mono finds the row clicked.</summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If m_addedRow IsNot Nothing AndAlso HitTest(e.X, e.Y).RowIndex <> m_addedRow.Index Then UpdateData()
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            MyBase.OnLeave(e)
+            EndAddedRow()
+        End Sub
+
+        ''' <summary>Writes the cell in edit and ends the line started in the new-row line.</summary>
+        Public Sub UpdateData()
+            If EndEdit() Then EndAddedRow()
+        End Sub
+
+        ''' <summary>
+        ''' Mono's own new-row handling adds the line at its first ended cell and then starts another;
+        ''' here the new-row line only marks where a line starts, in OnCellBeginEdit.
+        ''' </summary>
+        Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
+        End Sub
+
+        ''' <summary>
+        ''' An edit that begins in the new-row line starts a line: a new item of the source, shown above
+        ''' the new-row line, made the active row and handed to AfterRowInsert, then edited instead.
+        ''' </summary>
+        Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
+            If e.RowIndex < 0 OrElse e.RowIndex <> NewRowIndex Then
+                MyBase.OnCellBeginEdit(e)
+                Return
+            End If
+            e.Cancel = True
+            m_addedItem = CType(CType(CType(DataSource, BindingSource).List, IBindingList).AddNew(), IEditableObject)
+            m_addedRow = Rows(NewRowIndex - 1)
+            CurrentCell = m_addedRow.Cells(e.ColumnIndex)
+            RaiseEvent AfterRowInsert(Me, New RowEventArgs())
+            m_addedValues = ValuesOf(m_addedRow)
+            BeginEdit(True)
+        End Sub
+
+        Private Shared Function ValuesOf(ByVal row As DataGridViewRow) As Object()
+            Return row.Cells.Cast(Of DataGridViewCell)().Select(Function(cell) cell.Value).ToArray()
+        End Function
+
+        ''' <summary>
+        ''' Ends the started line: one the user left as AfterRowInsert made it is dropped, any other is
+        ''' added to the list, and one the data refuses (a duplicate or missing key) is dropped and the
+        ''' error shown. Returns whether a line was dropped.
+        ''' </summary>
+        Private Function EndAddedRow() As Boolean
+            Dim row As DataGridViewRow = m_addedRow
             Dim item As IEditableObject = m_addedItem
+            m_addedRow = Nothing
+            m_addedItem = Nothing
+            ' A list filled or cleared meanwhile has taken the line with it.
+            If row Is Nothing OrElse row.DataGridView IsNot Me Then Return False
+            If ValuesOf(row).SequenceEqual(m_addedValues) Then
+                item.CancelEdit()
+                Return True
+            End If
+            ' Adding raises ItemAdded once more, for which Mono's grid would show a second row, so the
+            ' source holds its events meanwhile.
             Dim source As BindingSource = CType(DataSource, BindingSource)
             Dim failure As Exception = Nothing
-            m_addedItem = Nothing
             source.RaiseListChangedEvents = False
             Try
                 item.EndEdit()
-                m_endedNewRow = e.RowIndex
             Catch ex As Exception
                 failure = ex
             Finally
                 source.RaiseListChangedEvents = True
             End Try
-            If failure Is Nothing Then Return
-            ' A line that cannot be added is dropped and the error shown.
+            If failure Is Nothing Then Return False
             item.CancelEdit()
             MessageBox.Show(failure.Message)
-        End Sub
-
-        Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
-            If m_endedNewRow >= 0 Then
-                Dim rowIndex As Integer = m_endedNewRow
-                m_endedNewRow = -1
-                CurrentCell = Rows(rowIndex).Cells(CurrentCell.ColumnIndex)
-                Return
-            End If
-            ' Mono also calls this when a list that is cleared or filled, or a row that is removed or
-            ' cancelled, moves the current row onto the new-row line; only the user, in this grid,
-            ' starts a row, by moving there.
-            If m_moveDepth > 1 OrElse Not ContainsFocus OrElse BindingContext(DataSource, DataMember).Count <> Rows.Count - 1 Then Return
-            MyBase.OnUserAddedRow(e)
-            m_addedItem = CType(CurrentRow.DataBoundItem, IEditableObject)
-            RaiseEvent AfterRowInsert(Me, New RowEventArgs())
-        End Sub
+            ' Mono does not give the keyboard back to the grid once the message is closed.
+            Focus()
+            Return True
+        End Function
     End Class
 
     ''' <summary>

@@ -2,6 +2,7 @@
 ' toolbars manager, which builds real menus, tool strips and context menus on its form when its
 ' initialisation ends. Look-only settings are accepted and kept; they do not change what is drawn.
 Imports System.ComponentModel
+Imports Infragistics.Win.UltraWinGrid
 
 Namespace Infragistics.Win.UltraWinToolbars
 
@@ -93,13 +94,30 @@ Namespace Infragistics.Win.UltraWinToolbars
                     Else
                         item = New ToolStripButton()
                     End If
-                    AddHandler item.Click, Sub(sender, e) RaiseEvent ToolClick(Me, New ToolClickEventArgs(root))
+                    AddHandler item.Click, Sub(sender, e)
+                                               UpdateGrids(DockWithinContainer)
+                                               RaiseEvent ToolClick(Me, New ToolClickEventArgs(root))
+                                           End Sub
                 End If
                 item.Name = root.Key
                 item.Tag = instance.InstanceProps.Caption
                 item.Image = TryCast(root.SharedProps.AppearancesSmall.Appearance?.Image, Image)
                 items.Add(item)
                 m_items.Add(New KeyValuePair(Of ToolStripItem, ToolBase)(item, root))
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' A tool takes no focus, so a click on it does not leave the grid being typed in: its cell and
+        ''' line are ended first, as leaving it would.
+        ''' </summary>
+        Private Shared Sub UpdateGrids(ByVal parent As Control)
+            For Each control As Control In parent.Controls
+                If TypeOf control Is UltraGrid Then
+                    CType(control, UltraGrid).UpdateData()
+                Else
+                    UpdateGrids(control)
+                End If
             Next
         End Sub
 

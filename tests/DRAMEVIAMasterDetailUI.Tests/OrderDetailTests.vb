@@ -1,7 +1,7 @@
 ''' <summary>The order dialog: jobs 6 to 10, and the rules that saving and cancelling rest on.</summary>
 Public Class OrderDetailTests
     <Fact>
-    Public Sub ANewLineTakesTheKeyOfTheEditedOrderAndTheProductPicked()
+    Public Sub LinesTypedIntoTheGridTakeTheKeyOfTheEditedOrderAndTheProductsPicked()
         Using list As frmOrderList = OpenList()
             SelectOrder(list, 10249)
             WithDialog(list, "mnuEdit",
@@ -9,14 +9,38 @@ Public Class OrderDetailTests
                     Dim grid As DataGridView = dialog.grdDetail
                     grid.Focus()
                     grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(grid.Columns.OfType(Of DataGridViewComboBoxColumn)().Single().Index)
-                    grid.BeginEdit(True)
-                    Dim products As ComboBox = CType(grid.EditingControl, ComboBox)
-                    products.SelectedIndex = products.FindStringExact("Queso Cabrales")
-                    grid.NotifyCurrentCellDirty(True)
-                    grid.EndEdit()
-                    Dim line As DataRow = CType(grid.CurrentRow.DataBoundItem, DataRowView).Row
-                    Assert.Equal(DataRowState.Added, line.RowState)
-                    Assert.Equal({10249, 11}, {line("OrderID"), line("ProductID")})
+                    TypeCell(grid, "Queso Cabrales")
+                    Press(grid, Keys.Tab, Keys.Tab)
+                    TypeCell(grid, "4")
+                    ' Off the line's last cell onto the new-row line, whose quantity is typed first.
+                    Press(grid, Keys.Tab, Keys.Tab, Keys.Right, Keys.Right)
+                    TypeCell(grid, "2")
+                    Press(grid, Keys.Left, Keys.Left)
+                    TypeCell(grid, "Singaporean Hokkien Fried Mee")
+                    Press(grid, Keys.Enter)
+                    Dim lines As IEnumerable(Of String) = CType(dialog.bsOrderDetail.DataSource, DataSetNorthWind).Order_Details.
+                        Select("", "ProductID", DataViewRowState.Added).Select(Function(line) String.Join(" ", line.ItemArray.Take(4)))
+                    Assert.Equal({"10249 11 0 4", "10249 42 0 2"}, lines)
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ALineLeftUntouchedOrRefusedByTheDataIsDroppedAndTheGridGoesOn()
+        Using list As frmOrderList = OpenList()
+            SelectOrder(list, 10249)
+            WithDialog(list, "mnuEdit",
+                Sub(dialog)
+                    Dim grid As DataGridView = dialog.grdDetail
+                    Dim lines As DataTable = CType(dialog.bsOrderDetail.DataSource, DataSetNorthWind).Order_Details
+                    grid.Focus()
+                    grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(grid.Columns.OfType(Of DataGridViewComboBoxColumn)().Single().Index)
+                    Press(grid, Keys.F2, Keys.Up)
+                    Assert.Equal({2, 3}, {lines.Rows.Count, grid.Rows.Count})
+                    Press(grid, Keys.Down)
+                    TypeCell(grid, "Tofu")
+                    Assert.True(WhileModal(Sub() Press(grid, Keys.Enter), AddressOf IsMessageBox))
+                    Assert.Equal({2, 3, 2}, {lines.Rows.Count, grid.Rows.Count, grid.CurrentCellAddress.Y})
                 End Sub)
         End Using
     End Sub

@@ -103,6 +103,27 @@ Friend Module Ui
         Return CType(list.bsList.Current, DataRowView).Row
     End Function
 
+    ''' <summary>Presses the keys in the grid, which handles them as it does those of the keyboard.</summary>
+    Friend Sub Press(ByVal grid As DataGridView, ByVal ParamArray keys() As Keys)
+        For Each key As Keys In keys
+            GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                Invoke(grid, {New KeyEventArgs(key)})
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ''' <summary>Types the text into the current cell (F2, then the text or the list item of that text).</summary>
+    Friend Sub TypeCell(ByVal grid As DataGridView, ByVal text As String)
+        Press(grid, Keys.F2)
+        If TypeOf grid.EditingControl Is ComboBox Then
+            Dim list As ComboBox = CType(grid.EditingControl, ComboBox)
+            list.SelectedIndex = list.FindStringExact(text)
+        Else
+            grid.EditingControl.Text = text
+        End If
+        grid.NotifyCurrentCellDirty(True)
+    End Sub
+
     ''' <summary>Adds a line to the lines that the dialog saves.</summary>
     Friend Sub AddLine(ByVal dialog As frmOrderDetail, ByVal orderID As Integer, ByVal productID As Integer)
         CType(dialog.bsOrderDetail.DataSource, DataSetNorthWind).Order_Details.Rows.Add(orderID, productID)
