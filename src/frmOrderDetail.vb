@@ -257,6 +257,7 @@ Public Class frmOrderDetail
                             Me.EditMode = DRAMEVIA.MasterDetail.UI.EditMode.None
                             RefreshToolbar()
                             oTransaction.Commit()
+                            row.AcceptChanges()
                         Else
                             oTransaction.Rollback()
                         End If
@@ -277,6 +278,7 @@ Public Class frmOrderDetail
                             Me.EditMode = DRAMEVIA.MasterDetail.UI.EditMode.None
                             RefreshToolbar()
                             oTransaction.Commit()
+                            CType(Me.m_bsOrder.Current, DataRowView).Row.AcceptChanges()
                         Else
                             oTransaction.Rollback()
                         End If

@@ -95,8 +95,19 @@ Namespace Infragistics.Win.UltraWinToolbars
                         item = New ToolStripButton()
                     End If
                     AddHandler item.Click, Sub(sender, e)
-                                               UpdateGrids(DockWithinContainer)
+                                               ' A tool takes no focus, so a click on it does not leave the grid
+                                               ' being typed in: grids end their cell and line first, as
+                                               ' leaving them would.
+                                               Dim controls() As Control = AllControls(DockWithinContainer).ToArray()
+                                               For Each grid As UltraGrid In controls.OfType(Of UltraGrid)()
+                                                   grid.UpdateData()
+                                               Next
                                                RaiseEvent ToolClick(Me, New ToolClickEventArgs(root))
+                                               ' Mono's bindings show no value that a tool puts back into the
+                                               ' data (a Cancel's RejectChanges), so bound controls read theirs.
+                                               For Each binding As Binding In controls.SelectMany(Function(control) control.DataBindings.Cast(Of Binding)())
+                                                   binding.ReadValue()
+                                               Next
                                            End Sub
                 End If
                 item.Name = root.Key
@@ -107,19 +118,15 @@ Namespace Infragistics.Win.UltraWinToolbars
             Next
         End Sub
 
-        ''' <summary>
-        ''' A tool takes no focus, so a click on it does not leave the grid being typed in: its cell and
-        ''' line are ended first, as leaving it would.
-        ''' </summary>
-        Private Shared Sub UpdateGrids(ByVal parent As Control)
+        ''' <summary>The controls within parent, at any depth.</summary>
+        Private Shared Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
             For Each control As Control In parent.Controls
-                If TypeOf control Is UltraGrid Then
-                    CType(control, UltraGrid).UpdateData()
-                Else
-                    UpdateGrids(control)
-                End If
+                Yield control
+                For Each child As Control In AllControls(control)
+                    Yield child
+                Next
             Next
-        End Sub
+        End Function
 
         ''' <summary>Shows the root tool's caption, Enabled and Visible on every item of its key.</summary>
         Private Sub RefreshItems(ByVal root As ToolBase)

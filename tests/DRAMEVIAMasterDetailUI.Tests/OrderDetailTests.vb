@@ -101,10 +101,31 @@ Public Class OrderDetailTests
             SelectOrder(list, 10248)
             WithDialog(list, "mnuEdit",
                 Sub(dialog)
-                    CurrentOrder(list)("Freight") = 1D
+                    Dim shown As String = dialog.txtFreight.Text
+                    dialog.txtFreight.Focus()
+                    dialog.txtFreight.Text = "1"
+                    Assert.Equal(1D, CDec(CurrentOrder(list)("Freight")))
                     ClickTool(dialog, "mnuCancel")
                     Assert.Equal(32.38D, CDec(CurrentOrder(list)("Freight")))
+                    Assert.Equal(shown, dialog.txtFreight.Text)
                     Assert.Equal(EditMode.None, dialog.EditMode)
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CancelAfterASaveKeepsTheOrderAsItWasSaved()
+        Using list As frmOrderList = OpenList()
+            WithDialog(list, "mnuNew",
+                Sub(dialog)
+                    CurrentOrder(list)("CustomerID") = "HANAR"
+                    ClickTool(dialog, "mnuSave")
+                    Dim saved As DataRow = CurrentOrder(list)
+                    ClickTool(dialog, "mnuEdit")
+                    saved("CustomerID") = "VINET"
+                    ClickTool(dialog, "mnuCancel")
+                    Assert.Same(saved, CurrentOrder(list))
+                    Assert.Equal({"HANAR", DataRowState.Unchanged.ToString()}, {CStr(saved("CustomerID")), saved.RowState.ToString()})
                 End Sub)
         End Using
     End Sub
