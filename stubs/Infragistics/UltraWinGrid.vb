@@ -96,6 +96,7 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
             Dim clickedAgain As Boolean = throughMouseClick AndAlso New Point(columnIndex, rowIndex) = CurrentCellAddress
+            If Not clickedAgain AndAlso Not CommitCell() Then Return False
             If m_addedRow IsNot Nothing AndAlso rowIndex <> m_addedRow.Index Then
                 If Not EndEdit() Then Return False
                 Dim toNewRow As Boolean = rowIndex >= 0 AndAlso rowIndex = NewRowIndex
@@ -120,19 +121,30 @@ Namespace Infragistics.Win.UltraWinGrid
 
         ''' <summary>A click off the started line ends it before Mono finds the row clicked.</summary>
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If Not CommitCell() Then Return
             If m_addedRow IsNot Nothing AndAlso HitTest(e.X, e.Y).RowIndex <> m_addedRow.Index Then UpdateData()
             MyBase.OnMouseDown(e)
         End Sub
 
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            If Not CommitCell() Then Return
             MyBase.OnLeave(e)
             EndAddedRow()
         End Sub
 
         ''' <summary>Writes the cell in edit and ends the line started in the new-row line.</summary>
         Public Sub UpdateData()
-            If EndEdit() Then EndAddedRow()
+            If CommitCell() AndAlso EndEdit() Then EndAddedRow()
         End Sub
+
+        ''' <summary>
+        ''' Writes the text of the cell in edit to its row. Mono's EndEdit, where the text does not
+        ''' parse, ends the row's edit instead, which adds a started line as it is (or fails on it), so
+        ''' the grid writes the cell first and stays there while it cannot.
+        ''' </summary>
+        Private Function CommitCell() As Boolean
+            Return Not IsCurrentCellInEditMode OrElse CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End Function
 
         ''' <summary>
         ''' Mono's own new-row handling adds the line at its first ended cell and then starts another;

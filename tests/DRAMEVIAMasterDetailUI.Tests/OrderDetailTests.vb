@@ -26,7 +26,7 @@ Public Class OrderDetailTests
     End Sub
 
     <Fact>
-    Public Sub ALineLeftUntouchedOrRefusedByTheDataIsDroppedAndTheGridGoesOn()
+    Public Sub ALineLeftUntouchedOrRefusedByTheDataIsDroppedAndOneNotParsedIsKept()
         Using list As frmOrderList = OpenList()
             SelectOrder(list, 10249)
             WithDialog(list, "mnuEdit",
@@ -41,6 +41,12 @@ Public Class OrderDetailTests
                     TypeCell(grid, "Tofu")
                     Assert.True(WhileModal(Sub() Press(grid, Keys.Enter), AddressOf IsMessageBox))
                     Assert.Equal({2, 3, 2}, {lines.Rows.Count, grid.Rows.Count, grid.CurrentCellAddress.Y})
+                    ' A price that does not parse keeps the line and its cell in edit, not added.
+                    Press(grid, Keys.Right)
+                    TypeCell(grid, "abc")
+                    Press(grid, Keys.Tab)
+                    Assert.Equal({2, 4}, {lines.Rows.Count, grid.Rows.Count})
+                    Assert.True(grid.IsCurrentCellInEditMode)
                 End Sub)
         End Using
     End Sub
