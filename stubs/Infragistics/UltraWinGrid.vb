@@ -22,6 +22,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private m_addedRow As DataGridViewRow
         Private m_addedItem As IEditableObject
         Private m_addedValues As Object()
+        ' Whether the current cell was reached by a click.
         Private m_currentClicked As Boolean
 
         ''' <summary>The current row, Nothing where there is none.</summary>
