@@ -7,8 +7,7 @@ Public Class OrderDetailTests
             WithDialog(list, "mnuEdit",
                 Sub(dialog)
                     Dim grid As DataGridView = dialog.grdDetail
-                    grid.Focus()
-                    grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(grid.Columns.OfType(Of DataGridViewComboBoxColumn)().Single().Index)
+                    ToNewRowLine(grid)
                     TypeCell(grid, "Queso Cabrales")
                     Press(grid, Keys.Tab, Keys.Tab)
                     TypeCell(grid, "4")
@@ -33,8 +32,7 @@ Public Class OrderDetailTests
                 Sub(dialog)
                     Dim grid As DataGridView = dialog.grdDetail
                     Dim lines As DataTable = CType(dialog.bsOrderDetail.DataSource, DataSetNorthWind).Order_Details
-                    grid.Focus()
-                    grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(grid.Columns.OfType(Of DataGridViewComboBoxColumn)().Single().Index)
+                    ToNewRowLine(grid)
                     Press(grid, Keys.F2, Keys.Up)
                     Assert.Equal({2, 3}, {lines.Rows.Count, grid.Rows.Count})
                     Press(grid, Keys.Down)

@@ -112,6 +112,12 @@ Friend Module Ui
         Next
     End Sub
 
+    ''' <summary>Makes the product cell of the grid's new-row line current, as a click there does.</summary>
+    Friend Sub ToNewRowLine(ByVal grid As DataGridView)
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(grid.Columns.OfType(Of DataGridViewComboBoxColumn)().Single().Index)
+    End Sub
+
     ''' <summary>Types the text into the current cell (F2, then the text or the list item of that text).</summary>
     Friend Sub TypeCell(ByVal grid As DataGridView, ByVal text As String)
         Press(grid, Keys.F2)
