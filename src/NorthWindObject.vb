@@ -44,8 +44,11 @@ Public Class NorthWindObject
 
     Public Function AddNewItem(ByVal ds As DataSetNorthWind) As DataSetNorthWind.OrdersRow
         Dim newRow As DataSetNorthWind.OrdersRow = ds.Orders.NewOrdersRow
+        ' Until the database gives its key, a new order takes a key below zero and below every
+        ' order the data set holds, so it clashes with none of them.
+        Dim lowest As Object = ds.Orders.Compute("MIN(OrderID)", "")
         With newRow
-            .OrderID = 68465
+            .OrderID = If(IsDBNull(lowest), 0, Math.Min(0, CInt(lowest))) - 1
         End With
         ds.Orders.Rows.Add(newRow)
         Return newRow

@@ -137,8 +137,13 @@ Public Class OrderDetailTests
     <Fact>
     Public Sub CancelOfANewOrderRemovesItsRow()
         Using list As frmOrderList = OpenList()
-            WithDialog(list, "mnuNew", Sub(dialog) ClickTool(dialog, "mnuCancel"))
-            Assert.Null(list.dsNorthWind.Orders.Rows.Find(68465))
+            Dim key As Object = Nothing
+            WithDialog(list, "mnuNew",
+                Sub(dialog)
+                    key = CurrentOrder(list)("OrderID")
+                    ClickTool(dialog, "mnuCancel")
+                End Sub)
+            Assert.Null(list.dsNorthWind.Orders.Rows.Find(key))
         End Using
     End Sub
 

@@ -53,6 +53,8 @@ Public Class OrderListTests
                     Assert.Equal(Count("SELECT COUNT(*) FROM Shippers"), dialog.cboShipVia.Items.Count)
                     Assert.Equal(Count("SELECT COUNT(*) FROM Products"), dialog.dsNorthWind.Tables("Products").Rows.Count)
                 End Sub)
+            ' Another new order, the first one still unsaved, takes a key of its own.
+            WithDialog(list, "mnuNew", Sub(dialog) Assert.Equal(2, list.dsNorthWind.Orders.GetChanges(DataRowState.Added).Rows.Count))
         End Using
     End Sub
 
