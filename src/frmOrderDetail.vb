@@ -160,8 +160,8 @@ Public Class frmOrderDetail
 
                     'Truong hop tra cuu
                     With Me
-                        .EnableNext = m_bsOrder.Position > 0
-                        .EnablePrevious = m_bsOrder.Position < iSelectedPosition - 1
+                        .EnableNext = m_bsOrder.Position < iSelectedPosition - 1
+                        .EnablePrevious = m_bsOrder.Position > 0
                         .EnableNew = True
                         ' Edit and Delete need at least one order row.
                         .EnableEdit = If(iSelectedPosition > 0, True, False)

@@ -173,8 +173,9 @@ Public Class OrderDetailTests
                     AssertEnabled(dialog, True, "mnuSave", "mnuCancel")
                     AssertEnabled(dialog, False, "mnuNew", "mnuEdit", "mnuRefresh", "mnuMoveNext", "popMovePrev")
                     ClickTool(dialog, "mnuCancel")
-                    AssertEnabled(dialog, True, "mnuNew", "mnuEdit", "mnuDelete", "popPrint", "mnuRefresh")
-                    AssertEnabled(dialog, False, "mnuSave", "mnuCancel")
+                    ' On the first of several orders: Next, not Previous.
+                    AssertEnabled(dialog, True, "mnuNew", "mnuEdit", "mnuDelete", "popPrint", "mnuRefresh", "mnuMoveNext")
+                    AssertEnabled(dialog, False, "mnuSave", "mnuCancel", "mnuMovePrev")
                 End Sub)
         End Using
     End Sub
