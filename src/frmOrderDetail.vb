@@ -375,9 +375,10 @@ Public Class frmOrderDetail
 
     Private Sub grdDetail_AfterRowInsert(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.RowEventArgs) Handles grdDetail.AfterRowInsert
         If m_eActionMode = UI.EditMode.AddNew Then
-            ' In AddNew the order has no database key yet. SaveData later overwrites OrderID on
-            ' every detail row with the key from InsertData.
-            grdDetail.ActiveRow.Cells("OrderID").Value = 54314
+            ' In AddNew the order has no database key yet, so the line takes the new order row's
+            ' own key. SaveData later overwrites OrderID on every detail row with the key from
+            ' InsertData.
+            grdDetail.ActiveRow.Cells("OrderID").Value = CType(Me.m_bsOrder.Current, DataRowView).Row.Item("OrderID")
         Else
             ' In Edit mode the new line takes the OrderID of the current order row.
             grdDetail.ActiveRow.Cells("OrderID").Value = CType(Me.m_bsOrder.Current, DataRowView).Row.Item("OrderID")

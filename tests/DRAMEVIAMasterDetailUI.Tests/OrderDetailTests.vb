@@ -21,6 +21,16 @@ Public Class OrderDetailTests
                         Select("", "ProductID", DataViewRowState.Added).Select(Function(line) String.Join(" ", line.ItemArray.Take(4)))
                     Assert.Equal({"10249 11 0 4", "10249 42 0 2"}, lines)
                 End Sub)
+            ' A line of a new order takes that order's key.
+            WithDialog(list, "mnuNew",
+                Sub(dialog)
+                    Dim grid As DataGridView = dialog.grdDetail
+                    ToNewRowLine(grid)
+                    TypeCell(grid, "Tofu")
+                    Press(grid, Keys.Enter)
+                    Dim line As DataRow = CType(dialog.bsOrderDetail.DataSource, DataSetNorthWind).Order_Details.Rows.Cast(Of DataRow)().Single()
+                    Assert.Equal(CurrentOrder(list)("OrderID"), line("OrderID"))
+                End Sub)
         End Using
     End Sub
 
