@@ -253,10 +253,11 @@ Public Class frmOrderDetail
                                 drv.OrderID = orderID
                             Next
                             Me.m_oObject.UpdateOrderDetailTable(ds.Order_Details, oTransaction)
-                            ' The mode is reset and the toolbar refreshed before Commit runs.
+                            ' The mode is reset and the toolbar refreshed only once Commit has
+                            ' run, so a failed commit leaves the form in AddNew to retry.
+                            oTransaction.Commit()
                             Me.EditMode = DRAMEVIA.MasterDetail.UI.EditMode.None
                             RefreshToolbar()
-                            oTransaction.Commit()
                             row.AcceptChanges()
                         Else
                             oTransaction.Rollback()
@@ -275,9 +276,9 @@ Public Class frmOrderDetail
                     Try
                         If Me.m_oObject.UpdateData(CType(Me.m_bsOrder.Current, DataRowView).Row, oTransaction) Then
                             Me.m_oObject.UpdateOrderDetailTable(CType(Me.bsOrderDetail.DataSource, DataSetNorthWind).Order_Details, oTransaction)
+                            oTransaction.Commit()
                             Me.EditMode = DRAMEVIA.MasterDetail.UI.EditMode.None
                             RefreshToolbar()
-                            oTransaction.Commit()
                             CType(Me.m_bsOrder.Current, DataRowView).Row.AcceptChanges()
                         Else
                             oTransaction.Rollback()
