@@ -19,6 +19,8 @@ Partial Public Class frmOrderList
             .Owner = Me
             'Hiện thị form chi tiết ở dạng ShowDialog
             .ShowDialog()
+            ' A form shown modally is not disposed when it closes.
+            .Dispose()
         End With
 
     End Sub

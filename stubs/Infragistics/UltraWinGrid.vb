@@ -172,6 +172,20 @@ Namespace Infragistics.Win.UltraWinGrid
             BeginEdit(True)
         End Sub
 
+        ''' <summary>
+        ''' A line still started when the grid goes (a cell whose text did not parse) is dropped
+        ''' first: Mono's own clearing of the rows would drop it midway and fail.
+        ''' </summary>
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso m_addedItem IsNot Nothing Then
+                CancelEdit()
+                m_addedItem.CancelEdit()
+                m_addedRow = Nothing
+                m_addedItem = Nothing
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
+
         Private Shared Function ValuesOf(ByVal row As DataGridViewRow) As Object()
             Return row.Cells.Cast(Of DataGridViewCell)().Select(Function(cell) cell.Value).ToArray()
         End Function
