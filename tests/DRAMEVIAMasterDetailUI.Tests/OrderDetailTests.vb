@@ -67,7 +67,7 @@ Public Class OrderDetailTests
                     Dim order As DataRow = CurrentOrder(list)
                     order("CustomerID") = "VINET"
                     order("EmployeeID") = 2
-                    AddLine(dialog, 54314, 14)
+                    AddLine(dialog, CInt(order("OrderID")), 14)
                     ClickTool(dialog, "mnuSave")
                     Assert.Equal(EditMode.None, dialog.EditMode)
                     Dim orderID As Integer = CInt(order("OrderID"))
@@ -100,7 +100,7 @@ Public Class OrderDetailTests
             WithDialog(list, "mnuNew",
                 Sub(dialog)
                     CurrentOrder(list)("CustomerID") = "HANAR"
-                    AddLine(dialog, 54314, 9999)
+                    AddLine(dialog, CInt(CurrentOrder(list)("OrderID")), 9999)
                     Assert.True(WhileModal(Sub() ClickTool(dialog, "mnuSave"), AddressOf IsMessageBox))
                     Assert.Equal(EditMode.AddNew, dialog.EditMode)
                 End Sub)
