@@ -10,6 +10,7 @@ need=()
 command -v mono >/dev/null || need+=(mono-complete)
 command -v mysqld >/dev/null || need+=(mariadb-server)
 command -v Xvfb >/dev/null || need+=(xvfb)
+command -v xdpyinfo >/dev/null || need+=(x11-utils)
 if [ ${#need[@]} -gt 0 ]; then
     apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y "${need[@]}"
 fi
@@ -31,10 +32,13 @@ if [ "$mode" = test ] || ! mysql -e 'USE northwind' 2>/dev/null; then
     mysql northwind < db/northwind.sql
 fi
 
+# An Xvfb of this run's own, on :99 or else a free display (one left by another run may go away
+# under this one); -displayfd prints the display once it takes connections, xdpyinfo waits for it.
 if [ -z "${DISPLAY:-}" ]; then
-    Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
-    export DISPLAY=:99
-    sleep 1
+    read -r -t 20 d < <(Xvfb :99 -screen 0 1280x1024x24 -displayfd 1 2>/dev/null) ||
+        read -r -t 20 d < <(Xvfb -screen 0 1280x1024x24 -displayfd 1 2>/dev/null)
+    export DISPLAY=":$d"
+    for _ in $(seq 20); do xdpyinfo >/dev/null 2>&1 && break; sleep 1; done
 fi
 
 if [ "$mode" = test ]; then
