@@ -107,6 +107,9 @@ Public Class OrderDetailTests
         End Using
         Assert.Equal(orders, Count("SELECT COUNT(*) FROM Orders"))
         Assert.Equal(0, Count("SELECT COUNT(*) FROM [Order Details] WHERE ProductID = 9999"))
+        ' The rolled-back insert used up a number; the next order takes it, so the orders the tests
+        ' leave are numbered with no gap, whatever order the tests ran in (../shared/ui-runs edit 10251).
+        Scalar("ALTER TABLE Orders AUTO_INCREMENT = 1")
     End Sub
 
     <Fact>
