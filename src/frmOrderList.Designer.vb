@@ -80,7 +80,7 @@ Partial Class frmOrderList
         Dim Appearance31 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance32 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance34 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Dim UltraWinToolbars1 As Infragistics.Win.UltraWinToolbars.UltraToolbar = New Infragistics.Win.UltraWinToolbars.UltraToolbar("MainToolbar")
+        Dim UltraToolbar1 As Infragistics.Win.UltraWinToolbars.UltraToolbar = New Infragistics.Win.UltraWinToolbars.UltraToolbar("MainToolbar")
         Dim PopupMenuTool8 As Infragistics.Win.UltraWinToolbars.PopupMenuTool = New Infragistics.Win.UltraWinToolbars.PopupMenuTool("popNew")
         Dim ButtonTool1 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("mnuNew")
         Dim ButtonTool2 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("mnuEdit")
@@ -95,7 +95,7 @@ Partial Class frmOrderList
         Dim ButtonTool10 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("mnuExport")
         Dim ButtonTool11 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("mnuPrint")
         Dim ButtonTool12 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("mnuHelp")
-        Dim UltraWinToolbars2 As Infragistics.Win.UltraWinToolbars.UltraToolbar = New Infragistics.Win.UltraWinToolbars.UltraToolbar("MainMenu")
+        Dim UltraToolbar2 As Infragistics.Win.UltraWinToolbars.UltraToolbar = New Infragistics.Win.UltraWinToolbars.UltraToolbar("MainMenu")
         Dim PopupMenuTool2 As Infragistics.Win.UltraWinToolbars.PopupMenuTool = New Infragistics.Win.UltraWinToolbars.PopupMenuTool("popEdit")
         Dim PopupMenuTool3 As Infragistics.Win.UltraWinToolbars.PopupMenuTool = New Infragistics.Win.UltraWinToolbars.PopupMenuTool("popEditCTPurchase")
         Dim PopupMenuTool4 As Infragistics.Win.UltraWinToolbars.PopupMenuTool = New Infragistics.Win.UltraWinToolbars.PopupMenuTool("popEditCTSale")
@@ -460,21 +460,21 @@ Partial Class frmOrderList
         Me.tbrMain.DockWithinContainerBaseType = GetType(System.Windows.Forms.Form)
         Me.tbrMain.ShowFullMenusDelay = 500
         Me.tbrMain.Style = Infragistics.Win.UltraWinToolbars.ToolbarStyle.OfficeXP
-        UltraWinToolbars1.DockedColumn = 0
-        UltraWinToolbars1.DockedRow = 1
+        UltraToolbar1.DockedColumn = 0
+        UltraToolbar1.DockedRow = 1
         ButtonTool1.InstanceProps.Caption = "New"
         ButtonTool9.InstanceProps.IsFirstInGroup = True
         ButtonTool11.InstanceProps.IsFirstInGroup = True
         ButtonTool12.InstanceProps.IsFirstInGroup = True
-        UltraWinToolbars1.NonInheritedTools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {PopupMenuTool8, ButtonTool1, ButtonTool2, ButtonTool3, ButtonTool4, ButtonTool5, ButtonTool6, ButtonTool7, ButtonTool8, PopupControlContainerTool1, ButtonTool9, ButtonTool10, ButtonTool11, ButtonTool12})
-        UltraWinToolbars1.Settings.ToolDisplayStyle = Infragistics.Win.UltraWinToolbars.ToolDisplayStyle.ImageAndText
-        UltraWinToolbars1.Text = "Main Toolbar"
-        UltraWinToolbars2.DockedColumn = 0
-        UltraWinToolbars2.DockedRow = 0
-        UltraWinToolbars2.IsMainMenuBar = True
-        UltraWinToolbars2.NonInheritedTools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {PopupMenuTool2, PopupMenuTool3, PopupMenuTool4})
-        UltraWinToolbars2.Text = "MainMenu"
-        Me.tbrMain.Toolbars.AddRange(New Infragistics.Win.UltraWinToolbars.UltraToolbar() {UltraWinToolbars1, UltraWinToolbars2})
+        UltraToolbar1.NonInheritedTools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {PopupMenuTool8, ButtonTool1, ButtonTool2, ButtonTool3, ButtonTool4, ButtonTool5, ButtonTool6, ButtonTool7, ButtonTool8, PopupControlContainerTool1, ButtonTool9, ButtonTool10, ButtonTool11, ButtonTool12})
+        UltraToolbar1.Settings.ToolDisplayStyle = Infragistics.Win.UltraWinToolbars.ToolDisplayStyle.ImageAndText
+        UltraToolbar1.Text = "Main Toolbar"
+        UltraToolbar2.DockedColumn = 0
+        UltraToolbar2.DockedRow = 0
+        UltraToolbar2.IsMainMenuBar = True
+        UltraToolbar2.NonInheritedTools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {PopupMenuTool2, PopupMenuTool3, PopupMenuTool4})
+        UltraToolbar2.Text = "MainMenu"
+        Me.tbrMain.Toolbars.AddRange(New Infragistics.Win.UltraWinToolbars.UltraToolbar() {UltraToolbar1, UltraToolbar2})
         Appearance35.Image = CType(resources.GetObject("Appearance35.Image"), Object)
         ButtonTool13.SharedPropsInternal.AppearancesSmall.Appearance = Appearance35
         ButtonTool13.SharedPropsInternal.Caption = "New..."
