@@ -167,7 +167,7 @@ Partial Class frmOrderList
         Me.grdList = New Infragistics.Win.UltraWinGrid.UltraGrid
         Me.bsList = New System.Windows.Forms.BindingSource(Me.components)
         Me.dsNorthWind = New DRAMEVIA.MasterDetail.UI.DataSetNorthWind
-        Me.Form1_Fill_Panel = New System.Windows.Forms.Panel
+        Me.frmOrderList_Fill_Panel = New System.Windows.Forms.Panel
         Me.spcBaseVoucherList = New System.Windows.Forms.SplitContainer
         Me.grdDetail = New Infragistics.Win.UltraWinGrid.UltraGrid
         Me.bsDetail = New System.Windows.Forms.BindingSource(Me.components)
@@ -180,7 +180,7 @@ Partial Class frmOrderList
         CType(Me.grdList, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.bsList, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.dsNorthWind, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Form1_Fill_Panel.SuspendLayout()
+        Me.frmOrderList_Fill_Panel.SuspendLayout()
         Me.spcBaseVoucherList.Panel1.SuspendLayout()
         Me.spcBaseVoucherList.Panel2.SuspendLayout()
         Me.spcBaseVoucherList.SuspendLayout()
@@ -281,16 +281,16 @@ Partial Class frmOrderList
         Me.dsNorthWind.DataSetName = "DataSetNorthWind"
         Me.dsNorthWind.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
-        'Form1_Fill_Panel
+        'frmOrderList_Fill_Panel
         '
-        Me.Form1_Fill_Panel.Controls.Add(Me.spcBaseVoucherList)
-        Me.Form1_Fill_Panel.Controls.Add(Me.lblTitle)
-        Me.Form1_Fill_Panel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Form1_Fill_Panel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Form1_Fill_Panel.Location = New System.Drawing.Point(0, 50)
-        Me.Form1_Fill_Panel.Name = "Form1_Fill_Panel"
-        Me.Form1_Fill_Panel.Size = New System.Drawing.Size(642, 470)
-        Me.Form1_Fill_Panel.TabIndex = 0
+        Me.frmOrderList_Fill_Panel.Controls.Add(Me.spcBaseVoucherList)
+        Me.frmOrderList_Fill_Panel.Controls.Add(Me.lblTitle)
+        Me.frmOrderList_Fill_Panel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.frmOrderList_Fill_Panel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.frmOrderList_Fill_Panel.Location = New System.Drawing.Point(0, 50)
+        Me.frmOrderList_Fill_Panel.Name = "frmOrderList_Fill_Panel"
+        Me.frmOrderList_Fill_Panel.Size = New System.Drawing.Size(642, 470)
+        Me.frmOrderList_Fill_Panel.TabIndex = 0
         '
         'spcBaseVoucherList
         '
@@ -626,7 +626,7 @@ Partial Class frmOrderList
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(642, 520)
-        Me.Controls.Add(Me.Form1_Fill_Panel)
+        Me.Controls.Add(Me.frmOrderList_Fill_Panel)
         Me.Controls.Add(Me._frmOrderList_Toolbars_Dock_Area_Left)
         Me.Controls.Add(Me._frmOrderList_Toolbars_Dock_Area_Right)
         Me.Controls.Add(Me._frmOrderList_Toolbars_Dock_Area_Top)
@@ -637,7 +637,7 @@ Partial Class frmOrderList
         CType(Me.grdList, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.bsList, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dsNorthWind, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Form1_Fill_Panel.ResumeLayout(False)
+        Me.frmOrderList_Fill_Panel.ResumeLayout(False)
         Me.spcBaseVoucherList.Panel1.ResumeLayout(False)
         Me.spcBaseVoucherList.Panel2.ResumeLayout(False)
         Me.spcBaseVoucherList.ResumeLayout(False)
@@ -648,7 +648,7 @@ Partial Class frmOrderList
 
     End Sub
     Friend WithEvents tbrMain As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager
-    Friend WithEvents Form1_Fill_Panel As System.Windows.Forms.Panel
+    Friend WithEvents frmOrderList_Fill_Panel As System.Windows.Forms.Panel
     Friend WithEvents _frmOrderList_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _frmOrderList_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _frmOrderList_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
