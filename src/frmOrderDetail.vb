@@ -146,10 +146,8 @@ Public Class frmOrderDetail
 
     Protected Overridable Sub RefreshToolbar()
         Try
-            Dim iSelectedPosition As Integer = 0
-            ' This holds the row count, not a position. Position is zero-based, so the last row is
-            ' at count - 1.
-            iSelectedPosition = m_bsOrder.Count()
+            ' Position is zero-based, so the last row is at count - 1.
+            Dim iRowCount As Integer = m_bsOrder.Count()
             Dim rowActive As DataRow = Nothing
 
             'Nếu là trạng thái none thì phải có dữ liệu
@@ -160,13 +158,13 @@ Public Class frmOrderDetail
 
                     'Truong hop tra cuu
                     With Me
-                        .EnableNext = m_bsOrder.Position < iSelectedPosition - 1
+                        .EnableNext = m_bsOrder.Position < iRowCount - 1
                         .EnablePrevious = m_bsOrder.Position > 0
                         .EnableNew = True
                         ' Edit and Delete need at least one order row.
-                        .EnableEdit = If(iSelectedPosition > 0, True, False)
+                        .EnableEdit = If(iRowCount > 0, True, False)
                         .EnableSave = False
-                        .EnableDelete = iSelectedPosition > 0
+                        .EnableDelete = iRowCount > 0
                         .EnableCancel = False
                         .EnablePost = True
                         .EnablePrint = True
@@ -180,7 +178,7 @@ Public Class frmOrderDetail
                         ' Browse is enabled whenever there is more than one row. For example, with
                         ' a count of 1 and position 0 it is disabled, and with a count of 3 and
                         ' position 0 it is enabled.
-                        If tbrMain.Tools.Exists("mnuBrowse") Then tbrMain.Tools("mnuBrowse").SharedProps.Enabled = If(m_bsOrder.Position < iSelectedPosition - 1 OrElse m_bsOrder.Position > 0, True, False)
+                        If tbrMain.Tools.Exists("mnuBrowse") Then tbrMain.Tools("mnuBrowse").SharedProps.Enabled = If(m_bsOrder.Position < iRowCount - 1 OrElse m_bsOrder.Position > 0, True, False)
                     End With
                     If Not IsNothing(rowActive) AndAlso rowActive.Table.Columns.Contains("Posted") Then
                         Dim bPosted As Boolean
