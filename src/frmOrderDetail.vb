@@ -162,7 +162,7 @@ Public Class frmOrderDetail
                         .EnablePrevious = m_bsOrder.Position > 0
                         .EnableNew = True
                         ' Edit and Delete need at least one order row.
-                        .EnableEdit = If(iRowCount > 0, True, False)
+                        .EnableEdit = iRowCount > 0
                         .EnableSave = False
                         .EnableDelete = iRowCount > 0
                         .EnableCancel = False
@@ -178,7 +178,7 @@ Public Class frmOrderDetail
                         ' Browse is enabled whenever there is more than one row. For example, with
                         ' a count of 1 and position 0 it is disabled, and with a count of 3 and
                         ' position 0 it is enabled.
-                        If tbrMain.Tools.Exists("mnuBrowse") Then tbrMain.Tools("mnuBrowse").SharedProps.Enabled = If(m_bsOrder.Position < iRowCount - 1 OrElse m_bsOrder.Position > 0, True, False)
+                        If tbrMain.Tools.Exists("mnuBrowse") Then tbrMain.Tools("mnuBrowse").SharedProps.Enabled = m_bsOrder.Position < iRowCount - 1 OrElse m_bsOrder.Position > 0
                     End With
                     If Not IsNothing(rowActive) AndAlso rowActive.Table.Columns.Contains("Posted") Then
                         Dim bPosted As Boolean
