@@ -247,8 +247,8 @@ Public Class frmOrderDetail
                             ' This loop sets the new key on every row of the Order_Details table,
                             ' not only the current order's lines. The table must therefore hold
                             ' just this order's lines when saving.
-                            For Each drv As DataSetNorthWind.Order_DetailsRow In ds.Order_Details.Rows
-                                drv.OrderID = orderID
+                            For Each detailRow As DataSetNorthWind.Order_DetailsRow In ds.Order_Details.Rows
+                                detailRow.OrderID = orderID
                             Next
                             Me.m_oObject.UpdateOrderDetailTable(ds.Order_Details, oTransaction)
                             ' The mode is reset and the toolbar refreshed only once Commit has
