@@ -102,11 +102,11 @@ Public Class NorthWindObject
             'Gán command select vào trong dataadapte
             da.SelectCommand = dbSelectCmd
             'tạo ra commandBuilder
-            Dim dbComd As DbCommandBuilder = .DbProviderFactory.CreateCommandBuilder
+            Dim dbCmdBuilder As DbCommandBuilder = .DbProviderFactory.CreateCommandBuilder
             'update Conflict Option to overwrite original values whne update
-            dbComd.ConflictOption = ConflictOption.OverwriteChanges
+            dbCmdBuilder.ConflictOption = ConflictOption.OverwriteChanges
             'Gán dataadapter source vào trong commandbuilder
-            dbComd.DataAdapter = da
+            dbCmdBuilder.DataAdapter = da
             ' The command builder copies the select command's connection and transaction onto the
             ' commands it generates, so these must be set before Update for the saved lines to
             ' join the caller's transaction.
