@@ -56,13 +56,11 @@ Public Class NorthWindObject
 
     Public Function InsertData(ByRef row As DataRow, ByVal ts As DbTransaction) As Integer
         ' An empty result gives 0.
-        Dim ret As Integer = CInt(ExecuteScalarTypedParam("Proc_InsertOrder", row, ts))
-        Return ret
+        Return CInt(ExecuteScalarTypedParam("Proc_InsertOrder", row, ts))
     End Function
 
     Public Function UpdateData(ByRef row As DataRow, ByVal ts As DbTransaction) As Boolean
-        Dim ret As Integer = ExecuteNoneQueryTypedParam("Proc_UpdateOrder", row, ts)
-        Return (ret > 0)
+        Return ExecuteNoneQueryTypedParam("Proc_UpdateOrder", row, ts) > 0
     End Function
 
     Protected Function ExecuteNoneQueryTypedParam(ByVal storeName As String, ByVal row As DataRow, ByVal ts As DbTransaction) As Integer
@@ -114,8 +112,7 @@ Public Class NorthWindObject
             dbSelectCmd.Transaction = ts
             ' Update returns the number of rows changed, so a table with no pending changes gives
             ' False even though nothing failed.
-            Dim ret As Integer = da.Update(table)
-            Return (ret > 0)
+            Return da.Update(table) > 0
         End With
     End Function
 
