@@ -101,7 +101,7 @@ Public Class NorthWindObject
             da.SelectCommand = dbSelectCmd
             'tạo ra commandBuilder
             Dim dbCmdBuilder As DbCommandBuilder = .DbProviderFactory.CreateCommandBuilder
-            'update Conflict Option to overwrite original values whne update
+            'update Conflict Option to overwrite original values when update
             dbCmdBuilder.ConflictOption = ConflictOption.OverwriteChanges
             'Gán dataadapter source vào trong commandbuilder
             dbCmdBuilder.DataAdapter = da

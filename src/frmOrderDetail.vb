@@ -31,7 +31,7 @@ Public Class frmOrderDetail
             m_eActionMode = Value
         End Set
     End Property
-#Region "Private memeber should merge to base class"
+#Region "Private member should merge to base class"
 
 #Region "Enable/Disable toolbar elements properties"
     Friend WriteOnly Property EnableNew() As Boolean
