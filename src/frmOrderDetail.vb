@@ -373,14 +373,9 @@ Public Class frmOrderDetail
     End Sub
 
     Private Sub grdDetail_AfterRowInsert(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.RowEventArgs) Handles grdDetail.AfterRowInsert
-        If m_eActionMode = UI.EditMode.AddNew Then
-            ' In AddNew the order has no database key yet, so the line takes the new order row's
-            ' own key. SaveData later overwrites OrderID on every detail row with the key from
-            ' InsertData.
-            grdDetail.ActiveRow.Cells("OrderID").Value = CType(Me.m_bsOrder.Current, DataRowView).Row.Item("OrderID")
-        Else
-            ' In Edit mode the new line takes the OrderID of the current order row.
-            grdDetail.ActiveRow.Cells("OrderID").Value = CType(Me.m_bsOrder.Current, DataRowView).Row.Item("OrderID")
-        End If
+        ' The new line takes the OrderID of the current order row. In AddNew the order has no
+        ' database key yet, so that is the new order row's own key; SaveData later overwrites
+        ' OrderID on every detail row with the key from InsertData.
+        grdDetail.ActiveRow.Cells("OrderID").Value = CType(Me.m_bsOrder.Current, DataRowView).Row.Item("OrderID")
     End Sub
 End Class
